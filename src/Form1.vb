@@ -11,6 +11,9 @@ Public Class Form1
         ' Setting SelectedItem raises SelectedIndexChanged, which sets the editor language to HTML
         ' at startup. The string must match a combo item exactly.
         ToolStripComboBox1.SelectedItem = "HTML"
+        ' Mono lays a toolbar text box out at the width of its text, so an empty search box would
+        ' have no width at all; the minimum keeps the width that the designer gives it.
+        ToolStripTextBox1.TextBox.MinimumSize = New Size(ToolStripTextBox1.Width, 0)
     End Sub
 
     Private Sub ToolStripButton1_Click(sender As Object, e As EventArgs) Handles ToolStripButton1.Click

@@ -51,6 +51,27 @@ Namespace FastColoredTextBoxNS
         Public Property SourceTextBox As FastColoredTextBox
         Public Property Zoom As Integer
 
+        ' The editor shows its selection (a search match, say) while another control has the focus.
+        Public Sub New()
+            HideSelection = False
+        End Sub
+
+        ''' <summary>A new text (an opened file, a cleared editor) starts a new undo history.</summary>
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(value As String)
+                MyBase.Text = value
+                ClearUndo()
+            End Set
+        End Property
+
+        ''' <summary>Pastes the clipboard's plain text.</summary>
+        Public Shadows Sub Paste()
+            MyBase.Paste(DataFormats.GetFormat(DataFormats.UnicodeText))
+        End Sub
+
         Public Sub OpenFile(fileName As String)
             Text = File.ReadAllText(fileName)
         End Sub
