@@ -37,9 +37,7 @@ Public Class Form1
         Save_Dialog.Title = "Save File."
         Save_Dialog.Filter = "HyperText Markup Language [HTML] | *.html; *.htm | Hypertext Preprocessor [PHP] | *.php | Extensible Markup Language [XML] | *.xml | JavaScript [JS] | *.js; *.javascript| Lua | *.lua | Visual Basic [VB] | *.vb | Structured Query Language [SQL] | *.sql | CSharp [C#] | *.cs"
         If Save_Dialog.ShowDialog = Windows.Forms.DialogResult.OK Then
-            ' Encoding.ASCII writes any character outside ASCII as "?", so such text does not
-            ' survive a save and reopen.
-            FastColoredTextBox1.SaveToFile(Save_Dialog.FileName, System.Text.Encoding.ASCII)
+            FastColoredTextBox1.SaveToFile(Save_Dialog.FileName, System.Text.Encoding.UTF8)
         End If
     End Sub
 
@@ -121,7 +119,7 @@ Public Class Form1
         Save_Dialog.Title = "Save File."
         Save_Dialog.Filter = "HyperText Markup Language [HTML] | *.html; *.htm | Hypertext Preprocessor [PHP] | *.php | Extensible Markup Language [XML] | *.xml | JavaScript [JS] | *.js; *.javascript| Lua | *.lua | Visual Basic [VB] | *.vb | Structured Query Language [SQL] | *.sql | CSharp [C#] | *.cs"
         If Save_Dialog.ShowDialog = Windows.Forms.DialogResult.OK Then
-            FastColoredTextBox1.SaveToFile(Save_Dialog.FileName, System.Text.Encoding.ASCII)
+            FastColoredTextBox1.SaveToFile(Save_Dialog.FileName, System.Text.Encoding.UTF8)
         End If
     End Sub
 
@@ -131,7 +129,7 @@ Public Class Form1
         ' With only "All Files", the saved name keeps whatever extension the user types.
         Save_Dialog.Filter = "All Files | *.*"
         If Save_Dialog.ShowDialog = Windows.Forms.DialogResult.OK Then
-            FastColoredTextBox1.SaveToFile(Save_Dialog.FileName, System.Text.Encoding.ASCII)
+            FastColoredTextBox1.SaveToFile(Save_Dialog.FileName, System.Text.Encoding.UTF8)
         End If
     End Sub
 
@@ -140,7 +138,7 @@ Public Class Form1
         Save_Dialog.Title = "Save File."
         Save_Dialog.Filter = "All Files | *.*"
         If Save_Dialog.ShowDialog = Windows.Forms.DialogResult.OK Then
-            FastColoredTextBox1.SaveToFile(Save_Dialog.FileName, System.Text.Encoding.ASCII)
+            FastColoredTextBox1.SaveToFile(Save_Dialog.FileName, System.Text.Encoding.UTF8)
         End If
     End Sub
 
