@@ -276,9 +276,9 @@ Public Class Form1
         Dim sTextToFind As String = ToolStripTextBox1.Text
         ' InStr gives the 1-based position of the first match, or 0 when there is none. The result
         ' is held in a String, so "If tChars" turns "0" into False and any other position into
-        ' True. An empty search text returns 1 and is reported as found, with nothing selected.
+        ' True. An empty search text would give 1, so it is reported as not found.
         Dim tChars As String = InStr(FastColoredTextBox1.Text, sTextToFind)
-        If tChars Then
+        If sTextToFind <> "" AndAlso tChars Then
             ' Focus comes before the selection is set so the highlighted match shows in the
             ' editor. Only the first match is ever selected, so repeated searches land on the same
             ' place.
