@@ -92,8 +92,8 @@ Partial Class Form1
         Me.SelectAllToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ClearToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator13 = New System.Windows.Forms.ToolStripSeparator()
-        Me.HideHTMLPreviewToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ShowHTMLPreviewToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HideHTMLPreviewToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.WebBrowser1 = New System.Windows.Forms.WebBrowser()
         Me.MenuStrip1.SuspendLayout()
         Me.ToolStrip1.SuspendLayout()
@@ -520,7 +520,7 @@ Partial Class Form1
         '
         'ContextMenuStrip1
         '
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.UndoToolStripMenuItem1, Me.RedoToolStripMenuItem1, Me.ToolStripSeparator3, Me.CutToolStripMenuItem1, Me.CopyToolStripMenuItem1, Me.PasteToolStripMenuItem1, Me.ToolStripSeparator11, Me.SelectAllToolStripMenuItem1, Me.ClearToolStripMenuItem1, Me.ToolStripSeparator13, Me.HideHTMLPreviewToolStripMenuItem1, Me.ShowHTMLPreviewToolStripMenuItem1})
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.UndoToolStripMenuItem1, Me.RedoToolStripMenuItem1, Me.ToolStripSeparator3, Me.CutToolStripMenuItem1, Me.CopyToolStripMenuItem1, Me.PasteToolStripMenuItem1, Me.ToolStripSeparator11, Me.SelectAllToolStripMenuItem1, Me.ClearToolStripMenuItem1, Me.ToolStripSeparator13, Me.ShowHTMLPreviewToolStripMenuItem1, Me.HideHTMLPreviewToolStripMenuItem1})
         Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
         Me.ContextMenuStrip1.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
         Me.ContextMenuStrip1.Size = New System.Drawing.Size(184, 220)
@@ -582,17 +582,17 @@ Partial Class Form1
         Me.ToolStripSeparator13.Name = "ToolStripSeparator13"
         Me.ToolStripSeparator13.Size = New System.Drawing.Size(180, 6)
         '
-        'HideHTMLPreviewToolStripMenuItem1
-        '
-        Me.HideHTMLPreviewToolStripMenuItem1.Name = "HideHTMLPreviewToolStripMenuItem1"
-        Me.HideHTMLPreviewToolStripMenuItem1.Size = New System.Drawing.Size(183, 22)
-        Me.HideHTMLPreviewToolStripMenuItem1.Text = "&Show HTML Preview"
-        '
         'ShowHTMLPreviewToolStripMenuItem1
         '
         Me.ShowHTMLPreviewToolStripMenuItem1.Name = "ShowHTMLPreviewToolStripMenuItem1"
         Me.ShowHTMLPreviewToolStripMenuItem1.Size = New System.Drawing.Size(183, 22)
-        Me.ShowHTMLPreviewToolStripMenuItem1.Text = "&Hide HTML Preview"
+        Me.ShowHTMLPreviewToolStripMenuItem1.Text = "&Show HTML Preview"
+        '
+        'HideHTMLPreviewToolStripMenuItem1
+        '
+        Me.HideHTMLPreviewToolStripMenuItem1.Name = "HideHTMLPreviewToolStripMenuItem1"
+        Me.HideHTMLPreviewToolStripMenuItem1.Size = New System.Drawing.Size(183, 22)
+        Me.HideHTMLPreviewToolStripMenuItem1.Text = "&Hide HTML Preview"
         '
         'WebBrowser1
         '
@@ -694,8 +694,8 @@ Partial Class Form1
     Friend WithEvents ShowHTMLPreviewToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents ToolStripSeparator12 As ToolStripSeparator
     Friend WithEvents ToolStripSeparator13 As ToolStripSeparator
-    Friend WithEvents HideHTMLPreviewToolStripMenuItem1 As ToolStripMenuItem
     Friend WithEvents ShowHTMLPreviewToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents HideHTMLPreviewToolStripMenuItem1 As ToolStripMenuItem
     Friend WithEvents ToolStripTextBox1 As ToolStripTextBox
     Friend WithEvents ToolStripButton5 As ToolStripButton
     Friend WithEvents ToolStripSeparator14 As ToolStripSeparator

@@ -245,10 +245,10 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' This item's caption is "Show HTML Preview", so its handler shows the preview. It updates the
-    ''' Options menu items and never changes the enabled state of the context menu items.
+    ''' The context menu's Show and Hide items update the Options menu items and never change the
+    ''' enabled state of the context menu items.
     ''' </summary>
-    Private Sub HideHTMLPreviewToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles HideHTMLPreviewToolStripMenuItem1.Click
+    Private Sub ShowHTMLPreviewToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ShowHTMLPreviewToolStripMenuItem1.Click
         WebBrowser1.Visible = False
         ShowHTMLPreviewToolStripMenuItem.Enabled = False
         HideHTMLPreviewToolStripMenuItem.Enabled = True
@@ -257,10 +257,7 @@ Public Class Form1
         WebBrowser1.Visible = True
     End Sub
 
-    ''' <summary>
-    ''' This item's caption is "Hide HTML Preview", so its handler hides the preview.
-    ''' </summary>
-    Private Sub ShowHTMLPreviewToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ShowHTMLPreviewToolStripMenuItem1.Click
+    Private Sub HideHTMLPreviewToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles HideHTMLPreviewToolStripMenuItem1.Click
         WebBrowser1.Visible = False
         ShowHTMLPreviewToolStripMenuItem.Enabled = True
         HideHTMLPreviewToolStripMenuItem.Enabled = False
@@ -325,8 +322,8 @@ Public Class Form1
         PasteToolStripMenuItem1.ForeColor = Color.Coral
         SelectAllToolStripMenuItem1.ForeColor = Color.Coral
         ClearToolStripMenuItem1.ForeColor = Color.Coral
-        HideHTMLPreviewToolStripMenuItem1.ForeColor = Color.Coral
         ShowHTMLPreviewToolStripMenuItem1.ForeColor = Color.Coral
+        HideHTMLPreviewToolStripMenuItem1.ForeColor = Color.Coral
         'ProgrammingLanguages
         ToolStripComboBox1.BackColor = Color.FromArgb(50, 50, 50)
         ToolStripComboBox1.ForeColor = Color.Coral
@@ -362,8 +359,8 @@ Public Class Form1
         PasteToolStripMenuItem1.ForeColor = Color.Black
         SelectAllToolStripMenuItem1.ForeColor = Color.Black
         ClearToolStripMenuItem1.ForeColor = Color.Black
-        HideHTMLPreviewToolStripMenuItem1.ForeColor = Color.Black
         ShowHTMLPreviewToolStripMenuItem1.ForeColor = Color.Black
+        HideHTMLPreviewToolStripMenuItem1.ForeColor = Color.Black
         'ProgrammingLanguages
         ToolStripComboBox1.BackColor = Color.White
         ToolStripComboBox1.ForeColor = Color.Black

@@ -195,10 +195,9 @@ Public Class Form1Tests
         Assert_Preview_Shown(False)
         Main_Form.ShowHTMLPreviewToolStripMenuItem.PerformClick()
         Assert_Preview_Shown(True)
-        ' In the context menu, the item captioned "Hide HTML Preview" is ShowHTMLPreviewToolStripMenuItem1.
-        Main_Form.ShowHTMLPreviewToolStripMenuItem1.PerformClick()
-        Assert_Preview_Shown(False)
         Main_Form.HideHTMLPreviewToolStripMenuItem1.PerformClick()
+        Assert_Preview_Shown(False)
+        Main_Form.ShowHTMLPreviewToolStripMenuItem1.PerformClick()
         Assert_Preview_Shown(True)
     End Sub
 
@@ -219,7 +218,7 @@ Public Class Form1Tests
         Assert.Equal(Fore.ToArgb(), Main_Form.OptionsToolStripMenuItem.ForeColor.ToArgb())
         Assert.Equal(Back.ToArgb(), Main_Form.ToolStrip1.BackColor.ToArgb())
         Assert.Equal(Editor_Back.ToArgb(), Editor.BackColor.ToArgb())
-        Assert.Equal(Fore.ToArgb(), Main_Form.ShowHTMLPreviewToolStripMenuItem1.ForeColor.ToArgb())
+        Assert.Equal(Fore.ToArgb(), Main_Form.HideHTMLPreviewToolStripMenuItem1.ForeColor.ToArgb())
         Assert.Equal(Fore.ToArgb(), Main_Form.ToolStripComboBox1.ForeColor.ToArgb())
         Assert.Equal(Fore.ToArgb(), Main_Form.ToolStripTextBox1.ForeColor.ToArgb())
     End Sub
