@@ -220,7 +220,7 @@ Public Class Form1
         FastColoredTextBox1.SelectAll()
     End Sub
 
-    Private Sub UpdateToolStripMenuItem_Click_1(sender As Object, e As EventArgs) Handles UpdateToolStripMenuItem.Click
+    Private Sub UpdateToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UpdateToolStripMenuItem.Click
         Update_Manager.Show()
     End Sub
 
