@@ -271,18 +271,17 @@ Public Class Form1
 
     Private Sub ToolStripButton5_Click(sender As Object, e As EventArgs) Handles ToolStripButton5.Click
         Dim sTextToFind As String = ToolStripTextBox1.Text
-        ' InStr gives the 1-based position of the first match, or 0 when there is none. The result
-        ' is held in a String, so "If tChars" turns "0" into False and any other position into
-        ' True. An empty search text would give 1, so it is reported as not found.
-        Dim tChars As String = InStr(FastColoredTextBox1.Text, sTextToFind)
-        If sTextToFind <> "" AndAlso tChars Then
+        ' InStr gives the 1-based position of the first match, or 0 (read as False) when there is
+        ' none. An empty search text would give 1, so it is reported as not found.
+        Dim iMatchPosition As Integer = InStr(FastColoredTextBox1.Text, sTextToFind)
+        If sTextToFind <> "" AndAlso iMatchPosition Then
             ' Focus comes before the selection is set so the highlighted match shows in the
             ' editor. Only the first match is ever selected, so repeated searches land on the same
             ' place.
             FastColoredTextBox1.Focus()
             ' Subtract 1 because SelectionStart is 0-based. For example, searching "bc" in "abc"
             ' gives InStr 2, so the selection starts at 1 and is 2 long.
-            FastColoredTextBox1.SelectionStart = (tChars - 1)
+            FastColoredTextBox1.SelectionStart = (iMatchPosition - 1)
             FastColoredTextBox1.SelectionLength = Len(sTextToFind)
             MsgBox("Text found!", MsgBoxStyle.Information, "Success!")
         Else
